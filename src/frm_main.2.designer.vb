@@ -1,0 +1,60 @@
+Partial Class frm_main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents tabcontainer1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents processentrycourtInformationGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents combobox_processEntryCourtName As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents combobox_processEntryInReAname As System.Windows.Forms.TextBox
+    Friend WithEvents textbox_processEntryCourtDate As System.Windows.Forms.TextBox
+    Friend WithEvents textbox_processEntryCourtCaseNumber As System.Windows.Forms.TextBox
+    Friend WithEvents combobox_processEntryInReA As System.Windows.Forms.ComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents combobox_processEntryInReBname As System.Windows.Forms.TextBox
+    Friend WithEvents combobox_returnEntryDocument As System.Windows.Forms.ComboBox
+    Friend WithEvents combobox_processEntryInReB As System.Windows.Forms.ComboBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents clientInformationGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents textbox_processentrypaymentdate As System.Windows.Forms.TextBox
+    Friend WithEvents textbox_processEntryDateInvoiced As System.Windows.Forms.TextBox
+    Friend WithEvents textbox_processentrypaymentreceived As System.Windows.Forms.TextBox
+    Friend WithEvents combobox_processentryclientcharge As System.Windows.Forms.ComboBox
+    Friend WithEvents combobox_processEntryClientName As System.Windows.Forms.ComboBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents processentryreturninformationgroupbox As System.Windows.Forms.GroupBox
+    Friend WithEvents textbox_processEntryDateReceived As System.Windows.Forms.TextBox
+    Friend WithEvents combobox_processEntryServeToLocation As System.Windows.Forms.ComboBox
+    Friend WithEvents combobox_processentryservetoindividual As System.Windows.Forms.ComboBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents returnentryserverpaygroupbox As System.Windows.Forms.GroupBox
+    Friend WithEvents textbox_returnentryserverpaydate As System.Windows.Forms.TextBox
+    Friend WithEvents textbox_returnentryserverpay As System.Windows.Forms.TextBox
+    Friend WithEvents combobox_returnEntryServerName As System.Windows.Forms.ComboBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents statusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents frm_ssStatusStripDateCompletedToolStripStatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents reportingButton As System.Windows.Forms.Button
+    Friend WithEvents setupButton As System.Windows.Forms.Button
+    Friend WithEvents buttonHelp As System.Windows.Forms.Button
+    Friend WithEvents buttonDuplicateRecord As System.Windows.Forms.Button
+    Friend WithEvents buttonAddNewRecord As System.Windows.Forms.Button
+    Friend WithEvents label_currentrecord As System.Windows.Forms.Label
+    Friend WithEvents Label_outstandingdocuments As System.Windows.Forms.Label
+    Friend WithEvents serviceofprocessinformation1groupbox As System.Windows.Forms.GroupBox
+
+End Class
