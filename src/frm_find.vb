@@ -21,7 +21,7 @@ Public Class frm_find
         combobox_searchin.Items.Clear()
         combobox_searchin.Items.Add("DocumentNumber")
 
-        For x = 0 To frm_mainInstance.controlArray.GetUpperBound(0)
+        For x As Integer = 0 To frm_mainInstance.controlArray.GetUpperBound(0)
             If Trim(frm_mainInstance.convertFromControlName(frm_mainInstance.controlArray(x).Name)) = "" Then Stop
 
             combobox_searchin.Items.Add(frm_mainInstance.convertFromControlName(frm_mainInstance.controlArray(x).Name))

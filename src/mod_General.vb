@@ -30,6 +30,17 @@ Module mod_General
         Dim ByteHash As Byte() = Md5.ComputeHash(ByteSourceText)
         Return Convert.ToBase64String(ByteHash)
     End Function
+    Public Sub setBusy(ByVal frm As Form, ByVal disableForm As Boolean, ByVal showPleaseWait As Boolean)
+        busy = True
+        frm.Cursor = Cursors.WaitCursor
+        If disableForm Then
+            frm.Enabled = False
+        End If
+        If showPleaseWait Then
+            frm_pleaseWaitInstance = New frm_pleaseWait
+            frm_pleaseWaitInstance.Show()
+        End If
+    End Sub
     Public Sub setUnBusy(ByVal frm As Form)
         If Not (frm Is Nothing) AndAlso Not (frm.Enabled) Then
             frm.Enabled = True

@@ -47,7 +47,7 @@ Module mod_db
         Catch ex As Exception
             Dim connectionError As String
             connectionError = ex.Message
-            If ex.Message.StartsWith("Access denied ") Then
+            If ex.Message.Contains("Access denied ") Then
                 If Not silently Then
                     MsgBox("The system is unable to log you in. Please verify your username and password and try again." & Environment.NewLine & " ----- " & Environment.NewLine & "If you continue to experience this difficulty, give us a call at (555) 010-0199.", MsgBoxStyle.Exclamation, "Error# 2:" & connectionError)
                 End If
@@ -81,7 +81,7 @@ Module mod_db
         End Try
         Return False
     End Function
-    Public Function deleteQuery(tableName As String, Optional ByVal where As String = "") As String
+    Public Function deleteQuery(tableName As String, Optional ByVal where As String = "") As Boolean
         verifyConnection()
         Try
             mySqlCommandInstance.CommandText = "DELETE FROM " & tableName & " WHERE " & IIf(where = String.Empty, "TRUE", where)
@@ -92,7 +92,7 @@ Module mod_db
             Return deleteQuery(tableName, where)
         End Try
     End Function
-    Public Function selectQuery(selection As String, tableName As String, Optional where As String = "", Optional ByVal limit As String = "") As String
+    Public Function selectQuery(selection As String, tableName As String, Optional where As String = "", Optional ByVal limit As String = "") As Boolean
         verifyConnection()
         Try
             mySqlCommandInstance.CommandText = "SELECT " & selection & " FROM " & tableName & " WHERE " & IIf(where = String.Empty, "TRUE", where) & IIf(limit = String.Empty, "", " LIMIT " & limit)
@@ -103,7 +103,7 @@ Module mod_db
 
         End Try
     End Function
-    Public Function insertQuery(tableName As String, variables() As String, values() As String) As String
+    Public Function insertQuery(tableName As String, variables() As String, values() As String) As Boolean
         Dim insertvalues As String = String.Empty
         For i = 0 To values.Length - 1 Step 1
             insertvalues = insertvalues & "'" & makeSQLSafe(values(i)) & "',"
@@ -118,7 +118,7 @@ Module mod_db
             Return insertQuery(tableName, variables, values)
         End Try
     End Function
-    Public Function updateQuery(tableName As String, variables() As String, values() As String, Optional where As String = "") As String
+    Public Function updateQuery(tableName As String, variables() As String, values() As String, Optional where As String = "") As Boolean
         Dim setvalues As String = String.Empty
         For i = 0 To variables.Length - 1 Step 1
             setvalues = setvalues & variables(i) & " = '" & makeSQLSafe(values(i)) & "',"
@@ -134,7 +134,7 @@ Module mod_db
             Return updateQuery(tableName, variables, values, where)
         End Try
     End Function
-    Public Function rawQuery(sqlStatement As String) As String
+    Public Function rawQuery(sqlStatement As String) As Boolean
         verifyConnection()
         Try
             mySqlCommandInstance.CommandText = sqlStatement
