@@ -46,6 +46,7 @@ Partial Public Class frm_main
         Dim i As Integer
         For Each controlToChange In controlArray
             maxLength = 0
+            AddHandler controlToChange.KeyPress, AddressOf controlArray_KeyPress
             ' combobox
             If TypeOf controlToChange Is ComboBox Then
 
@@ -86,7 +87,7 @@ Partial Public Class frm_main
                 currentDocumentNumber = 1
             Else
                 lastRecord = selectQuery("*", "records", "DocumentNumber='" & currentDocumentNumber & "'", "")
-                If Not mySqlDataReaderInstance Is Nothing Then
+                If Not mySqlDataReaderInstance.HasRows Then
                     currentDocumentNumber = 1
                 End If
                 mySqlDataReaderInstance.Close()
@@ -140,6 +141,10 @@ Partial Public Class frm_main
         Return keyChar
 
     End Function
+
+    Private Sub controlArray_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+        e.Handled = (processKeyPressFor(sender, e.KeyChar) = Nothing)
+    End Sub
 
     ' SAVE THE INPUT DATA
     Public Function saveControlData(ByVal controlName As String) As String

@@ -19,7 +19,7 @@ Module mod_fileio
                     sr = New System.IO.StreamReader(fs)
                     sr.BaseStream.Seek(0, IO.SeekOrigin.Begin)
                     While Not sr.EndOfStream
-                        content = content & sr.ReadLine & Environment.NewLine
+                        content = content & sr.ReadLine & vbCrLf
                     End While
                     content = content.Substring(0, content.Length - 2)
                     Exit While
@@ -35,11 +35,11 @@ Module mod_fileio
             sw = New System.IO.StreamWriter(fs)
             sw.BaseStream.Seek(0, IO.SeekOrigin.Begin)
 
-            Dim foundAt As Integer = content.IndexOf(Environment.NewLine & linetopic & "=")
+            Dim foundAt As Integer = content.IndexOf(vbCrLf & linetopic & "=")
             Dim endLineAt As Integer
             If foundAt < 1 And content.IndexOf(linetopic & "=") < 1 Then
                 foundAt = 1
-                endLineAt = content.IndexOf(Environment.NewLine, (foundAt + 2)) + 1
+                endLineAt = content.IndexOf(vbCrLf, (foundAt + 2)) + 1
                 If endLineAt < 1 Then
                     content = ""
                 Else
@@ -47,7 +47,7 @@ Module mod_fileio
                 End If
             Else
 
-                endLineAt = content.IndexOf(Environment.NewLine, (foundAt + 2)) + 1
+                endLineAt = content.IndexOf(vbCrLf, (foundAt + 2)) + 1
                 If endLineAt = 0 Then
                     content = content.Replace(content.Substring(foundAt), "")
                 Else
@@ -66,7 +66,7 @@ Module mod_fileio
             If sw.BaseStream.Position = 0 Then
                 sw.Write(linetopic & delimiter & lineValue)
             Else
-                sw.Write(Environment.NewLine & linetopic & delimiter & lineValue)
+                sw.Write(vbCrLf & linetopic & delimiter & lineValue)
             End If
             sw.Close()
             fs.Close()
