@@ -37,7 +37,7 @@ Public Class frm_setupUsers
             onlineCredentialsGroupBox.Top = contactInformationGroupBox.Top + contactInformationGroupBox.Height + 10
             Me.Height = Me.Height - 20
             loadNames()
-            populateClient(global_clientname)
+            updateFields(global_clientname)
         ElseIf mode = "Aliases" Then
             modeSingularForm = "Alias"
             modePluralForm = "Aliases"
@@ -61,7 +61,7 @@ Public Class frm_setupUsers
             ' Covers both the shrunken contact group and the hidden credentials group.
             Me.Height = Me.Height - 170
             loadNames()
-            populateAlias(global_aliasname)
+            updateFields(global_aliasname)
         ElseIf mode = "Servers" Then
             modeSingularForm = "Server"
             modePluralForm = "Servers"
@@ -79,7 +79,7 @@ Public Class frm_setupUsers
             'Reduce the height of the form
             Me.Height = Me.Height - 20
             loadNames()
-            populateServer(global_servername)
+            updateFields(global_servername)
         End If
 
         bigCaptionLabel.Text = "Setup " & modePluralForm
