@@ -8,6 +8,11 @@ Public Class frm_Login
 
         ' connecttoserver tells the user why a log-in failed.
         If connecttoserver(True, False) Then
+            ' /debug repairs the stored dates through frm_debug before the main window opens.
+            If My.Application.CommandLineArgs.Contains("/debug") Then
+                debugInstance = New frm_debug
+                debugInstance.Show()
+            End If
             frm_mainInstance = New frm_main
             frm_mainInstance.Show()
         End If
