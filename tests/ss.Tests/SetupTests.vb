@@ -24,7 +24,7 @@ Public Class SetupTests
         Insert(table, singular & "name", "First")
         Insert(table, singular & "name", "Chosen")
         LogIn()
-        GetType(frm_main).Assembly.GetType("ss.mod_Globals").GetField("global_" & singular & "name").SetValue(Nothing, "Chosen")
+        GetType(mod_Globals).GetField("global_" & singular & "name").SetValue(Nothing, "Chosen")
 
         Dim setup = OpenSetup(mode)
         setup.cityTextbox.Text = "Springfield"
@@ -35,7 +35,7 @@ Public Class SetupTests
         Assert.Equal("Springfield", Scalar("SELECT " & singular & "city FROM " & table & " WHERE " & singular & "name='Chosen'"))
         Assert.Equal("12345", Scalar("SELECT " & singular & "zip FROM " & table & " WHERE " & singular & "name='Chosen'"))
         Assert.Equal("", Scalar("SELECT " & singular & "city FROM " & table & " WHERE " & singular & "name='First'"))
-        Assert.Equal("Springfield", GetType(frm_main).Assembly.GetType("ss.mod_Globals").GetField("global_" & singular & "city").GetValue(Nothing))
+        Assert.Equal("Springfield", GetType(mod_Globals).GetField("global_" & singular & "city").GetValue(Nothing))
     End Sub
 
     <Fact>
