@@ -1,6 +1,7 @@
 -- Tables of the database the program works on; setup-database.sh loads this file.
 -- Records are numbered 1 to N. Columns 3, 15 and 18 of SELECT * are the court date, the date
--- invoiced and the date served, which the pending-papers report reformats by position.
+-- invoiced and the date served, which the pending-papers report reformats by position. The charges,
+-- the payment received and the server's pay and fee are numbers, which the reports compare.
 
 CREATE TABLE records (
   documentnumber INT NOT NULL PRIMARY KEY,
@@ -13,8 +14,8 @@ CREATE TABLE records (
   processentryinrebname VARCHAR(255) NOT NULL DEFAULT '',
   returnentrydocument VARCHAR(255) NOT NULL DEFAULT '',
   processentryclientname VARCHAR(255) NOT NULL DEFAULT '',
-  processentryclientcharge VARCHAR(255) NOT NULL DEFAULT '',
-  processentrypaymentreceived VARCHAR(255) NOT NULL DEFAULT '',
+  processentryclientcharge DOUBLE NOT NULL DEFAULT 0,
+  processentrypaymentreceived DOUBLE NOT NULL DEFAULT 0,
   processentrypaymentdate VARCHAR(255) NOT NULL DEFAULT '',
   processentrydatereceived VARCHAR(255) NOT NULL DEFAULT '',
   processentryservetolocation VARCHAR(255) NOT NULL DEFAULT '',
@@ -22,15 +23,15 @@ CREATE TABLE records (
   processentryservetoindividual VARCHAR(255) NOT NULL DEFAULT '',
   returnentryservername VARCHAR(255) NOT NULL DEFAULT '',
   returnentrydateserved VARCHAR(255) NOT NULL DEFAULT '',
-  returnentryserverpay VARCHAR(255) NOT NULL DEFAULT '',
-  returnentryserverfee VARCHAR(255) NOT NULL DEFAULT '',
+  returnentryserverpay DOUBLE NOT NULL DEFAULT 0,
+  returnentryserverfee DOUBLE NOT NULL DEFAULT 0,
   returnentryserverpaydate VARCHAR(255) NOT NULL DEFAULT '',
   processentrypriority VARCHAR(255) NOT NULL DEFAULT '',
-  processentryprioritycharge VARCHAR(255) NOT NULL DEFAULT '',
+  processentryprioritycharge DOUBLE NOT NULL DEFAULT 0,
   processentrysubpoena VARCHAR(255) NOT NULL DEFAULT '',
-  processentrysubpoenacharge VARCHAR(255) NOT NULL DEFAULT '',
+  processentrysubpoenacharge DOUBLE NOT NULL DEFAULT 0,
   processentrycustomadditionalservice VARCHAR(255) NOT NULL DEFAULT '',
-  processentrycustomadditionalservicecharge VARCHAR(255) NOT NULL DEFAULT '',
+  processentrycustomadditionalservicecharge DOUBLE NOT NULL DEFAULT 0,
   processentryinstructions TEXT NOT NULL DEFAULT '',
   returnentrycomments TEXT NOT NULL DEFAULT '',
   returnentrydescription TEXT NOT NULL DEFAULT '',

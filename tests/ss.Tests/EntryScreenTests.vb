@@ -41,6 +41,19 @@ Public Class EntryScreenTests
     End Sub
 
     <Fact>
+    Public Sub EmptiedChargeIsSavedAsZero()
+        ResetDatabase()
+        Insert("records", "documentnumber", "1", "processentryprioritycharge", "15")
+        Dim main = LogIn()
+        Assert.Equal("15", main.textbox_processEntryPriorityCharge.Text)
+
+        main.textbox_processEntryPriorityCharge.Text = ""
+        Raise(main.textbox_processEntryPriorityCharge, "OnLeave", EventArgs.Empty)
+
+        Assert.Equal("0", Scalar("SELECT processentryprioritycharge FROM records WHERE documentnumber=1"))
+    End Sub
+
+    <Fact>
     Public Sub NewComboValueIsKeptInConfigAndOfferedAfterAReload()
         ResetDatabase()
         AddRecords(1)

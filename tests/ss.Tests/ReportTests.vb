@@ -82,12 +82,17 @@ Public Class ReportTests
         ResetDatabase()
         Insert("records", "documentnumber", "1", "processentrycourtcasenumber", "CASE-OWED", "returnentryserverfee", "40", "returnentryserverpay", "25")
         Insert("records", "documentnumber", "2", "processentrycourtcasenumber", "CASE-SETTLED", "returnentryserverfee", "25", "returnentryserverpay", "25")
+        Insert("records", "documentnumber", "3", "processentrycourtcasenumber", "CASE-HUNDRED", "returnentryserverfee", "100", "returnentryserverpay", "25")
+        Insert("records", "documentnumber", "4", "processentrycourtcasenumber", "CASE-OVERPAID", "returnentryserverfee", "40", "returnentryserverpay", "300")
         LogIn()
 
         Dim viewer = OpenReport(Of frm_crystalreportscontainer_accountspayable)("Financial Reports", "Accounts Payable", True)
 
         Assert.Contains("CASE-OWED", viewer.Text)
         Assert.DoesNotContain("CASE-SETTLED", viewer.Text)
+        ' Compared as numbers, not as text.
+        Assert.Contains("CASE-HUNDRED", viewer.Text)
+        Assert.DoesNotContain("CASE-OVERPAID", viewer.Text)
     End Sub
 
     <Fact>
