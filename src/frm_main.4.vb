@@ -129,7 +129,7 @@ Partial Public Class frm_main
 
     ''' <summary>
     ''' Rebuilds the client choices from distinct client names in the clients table, then appends a
-    ''' blank item when FindString finds none.
+    ''' blank item when there is none.
     ''' </summary>
     Private Sub loadClientsComboBox()
         combobox_processEntryClientName.Items.Clear()
@@ -137,9 +137,8 @@ Partial Public Class frm_main
         selectQuery("DISTINCT clientname", "clients", "", "")
 
         While mySqlDataReaderInstance.Read
-            ' FindString matches by prefix and ignores case. A name that is the start of one
-            ' already listed, such as "Smith" after "Smith & Co", is not added.
-            If combobox_processEntryClientName.FindString(CStr(mySqlDataReaderInstance("clientname"))) = -1 Then
+            ' FindStringExact ignores case: a name that differs from a listed one only in case is not added.
+            If combobox_processEntryClientName.FindStringExact(CStr(mySqlDataReaderInstance("clientname"))) = -1 Then
                 combobox_processEntryClientName.Items.Add(mySqlDataReaderInstance("clientname"))
             End If
         End While
@@ -148,7 +147,7 @@ Partial Public Class frm_main
         ' consumed first.
         closeDataReader()
 
-        If combobox_processEntryClientName.FindString("") = -1 Then
+        If combobox_processEntryClientName.FindStringExact("") = -1 Then
             combobox_processEntryClientName.Items.Add("")
         End If
     End Sub
@@ -163,14 +162,14 @@ Partial Public Class frm_main
         selectQuery("DISTINCT servername", "servers", "", "")
 
         While mySqlDataReaderInstance.Read
-            If combobox_returnEntryServerName.FindString(CStr(mySqlDataReaderInstance("servername"))) = -1 Then
+            If combobox_returnEntryServerName.FindStringExact(CStr(mySqlDataReaderInstance("servername"))) = -1 Then
                 combobox_returnEntryServerName.Items.Add(mySqlDataReaderInstance("servername"))
             End If
         End While
 
         closeDataReader()
 
-        If combobox_returnEntryServerName.FindString("") = -1 Then
+        If combobox_returnEntryServerName.FindStringExact("") = -1 Then
             combobox_returnEntryServerName.Items.Add("")
         End If
     End Sub

@@ -54,6 +54,28 @@ Public Class EntryScreenTests
     End Sub
 
     <Fact>
+    Public Sub RecordWithoutClientOrServerShowsThemEmptyAndLeavingKeepsItsClientEmpty()
+        ResetDatabase()
+        Insert("clients", "clientname", "Baker Law")
+        Insert("clients", "clientname", "Baker")
+        Insert("servers", "servername", "Sam Server")
+        Insert("records", "documentnumber", "1", "processentryclientname", "Baker Law", "returnentryservername", "Sam Server")
+        Insert("records", "documentnumber", "2", "processentrycourtcasenumber", "CASE-2")
+        Dim main = LogIn()
+        Assert.Equal("Baker Law", main.combobox_processEntryClientName.Text)
+        Assert.Equal("Sam Server", main.combobox_returnEntryServerName.Text)
+
+        main.buttonNextRecord.PerformClick()
+        Assert.Equal("", main.combobox_processEntryClientName.Text)
+        Assert.Equal("", main.combobox_returnEntryServerName.Text)
+        Raise(main.combobox_processEntryClientName, "OnLeave", EventArgs.Empty)
+
+        Assert.Equal("", Scalar("SELECT processentryclientname FROM records WHERE documentnumber=2"))
+        Assert.Contains("Baker Law", main.combobox_processEntryClientName.Items.Cast(Of Object).Select(Function(item) item.ToString))
+        Assert.Contains("Baker", main.combobox_processEntryClientName.Items.Cast(Of Object).Select(Function(item) item.ToString))
+    End Sub
+
+    <Fact>
     Public Sub NewComboValueIsKeptInConfigAndOfferedAfterAReload()
         ResetDatabase()
         AddRecords(1)
