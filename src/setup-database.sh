@@ -1,7 +1,9 @@
 #!/usr/bin/env bash
 # Creates the database, its tables (schema.sql) and the master login, as MariaDB's root, and sets
 # the server's sql_mode to one that is not strict: the entry screen saves an emptied charge as '',
-# which a strict server refuses for a number column and a lenient one stores as 0.
+# which a strict server refuses for a number column and a lenient one stores as 0. The master login
+# may rename a row of mysql.user (the setup form renames a client's or server's login that way); on
+# MariaDB that view's definer, mariadb.sys, is given UPDATE on the User column of mysql.global_priv.
 # Usage: setup-database.sh [database] [master username] [master password]
 set -euo pipefail
 db=${1:-ss}
@@ -17,5 +19,6 @@ USE \`$db\`;
 SOURCE schema.sql;
 GRANT ALL PRIVILEGES ON \`$db\`.* TO '$user'@'%' IDENTIFIED BY '$pass' WITH GRANT OPTION;
 GRANT CREATE USER ON *.* TO '$user'@'%';
-GRANT SELECT, DELETE ON mysql.user TO '$user'@'%';
+GRANT SELECT, UPDATE, DELETE ON mysql.user TO '$user'@'%';
+GRANT UPDATE (User) ON mysql.global_priv TO 'mariadb.sys'@'localhost';
 SQL

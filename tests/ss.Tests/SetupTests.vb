@@ -107,4 +107,26 @@ Public Class SetupTests
         Assert.Equal("", Scalar("SELECT password FROM clients WHERE clientname='Acme'"))
     End Sub
 
+    <Fact>
+    Public Sub ChangedUsernameRenamesTheLogin()
+        ResetDatabase()
+        Dim firstUsername = NewUsername("s"c), secondUsername = NewUsername("s"c)
+        Insert("servers", "servername", "Sam")
+        LogIn()
+        global_servername = "Sam"
+        Dim first = OpenSetup("Servers")
+        first.usernameTextbox.Text = firstUsername
+        first.passwordTextbox.Text = "serverpw"
+        first.buttonSaveClose.PerformClick()
+
+        Dim second = OpenSetup("Servers")
+        second.usernameTextbox.Text = secondUsername
+        second.buttonSaveClose.PerformClick()
+
+        Assert.True(second.IsDisposed)
+        Assert.True(LoginExists(secondUsername))
+        Assert.False(LoginExists(firstUsername))
+        Assert.Equal(secondUsername, Scalar("SELECT username FROM servers WHERE servername='Sam'"))
+    End Sub
+
 End Class
