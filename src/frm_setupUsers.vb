@@ -124,6 +124,9 @@ Public Class frm_setupUsers
         If MsgBox("Are you sure that you would like to delete this " & modeSingularForm & "?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo) = vbYes Then
             deleteQuery(modePluralForm.ToLower, modeSingularForm & "name='" & MySqlHelper.EscapeString(nameComboBox.Text) & "'")
             closeDataReader()
+            ' A client's or server's database login goes with it.
+            If mode = "Clients" AndAlso global_clientusername <> "" Then deleteSubUser(global_clientusername)
+            If mode = "Servers" AndAlso global_serverusername <> "" Then deleteSubUser(global_serverusername)
             ' The fields are cleared before the name leaves the list, so they stay blank if no row
             ' remains to load.
             blankFields(nameComboBox.Text)
@@ -258,7 +261,11 @@ Public Class frm_setupUsers
         End If
 
         selectQuery("*", modePluralForm.ToLower, modeSingularForm.ToLower & "name='" & MySqlHelper.EscapeString(name) & "'", "")
-        mySqlDataReaderInstance.Read()
+        ' A name with no row, such as the placeholder of an empty table, loads nothing.
+        If Not mySqlDataReaderInstance.Read() Then
+            closeDataReader()
+            Exit Sub
+        End If
 
         'Re-assign the combo box value here since this is the first time we're loading it
         nameComboBox.Enabled = False
@@ -293,7 +300,10 @@ Public Class frm_setupUsers
         End If
 
         selectQuery("*", modePluralForm.ToLower, modeSingularForm.ToLower & "name='" & MySqlHelper.EscapeString(name) & "'", "")
-        mySqlDataReaderInstance.Read()
+        If Not mySqlDataReaderInstance.Read() Then
+            closeDataReader()
+            Exit Sub
+        End If
 
         'Re-assign the combo box value here since this is the first time we're loading it
         nameComboBox.Enabled = False
@@ -334,7 +344,10 @@ Public Class frm_setupUsers
         End If
 
         selectQuery("*", modePluralForm.ToLower, modeSingularForm.ToLower & "name='" & MySqlHelper.EscapeString(name) & "'", "")
-        mySqlDataReaderInstance.Read()
+        If Not mySqlDataReaderInstance.Read() Then
+            closeDataReader()
+            Exit Sub
+        End If
 
         'Re-assign the combo box value here since this is the first time we're loading it
         nameComboBox.Enabled = False
@@ -498,28 +511,18 @@ Public Class frm_setupUsers
         If oldUsername.Trim <> usernameTextbox.Text.Trim Then
             ' The steps below run only when the trimmed username differs from the one loaded.
             If oldUsername <> "" Then
-                'Update the user by its name
-                Dim fieldsToUpdate() As String
-                Dim fieldsValues() As String
-                ReDim fieldsToUpdate(0), fieldsValues(0)
-                fieldsToUpdate(0) = "User"
-                fieldsValues(0) = master_username & "." & usernameTextbox.Text
-                ' Renames the existing login row in mysql.user instead of creating a second login.
-                updateQuery("mysql.user", fieldsToUpdate, fieldsValues, "User='" & master_username & "." & MySqlHelper.EscapeString(oldUsername) & "'")
-                closeDataReader()
-
-                'Update the password
-                If oldPassword.Trim <> passwordTextbox.Text.Trim Then
-                    ' Must follow the rename, because the WHERE looks up the login by its new
-                    ' name.
-                    rawQuery("UPDATE mysql.user SET Password = PASSWORD('" & MySqlHelper.EscapeString(passwordTextbox.Text) & "') WHERE User='" & master_username & "." & MySqlHelper.EscapeString(usernameTextbox.Text) & "'")
-                    closeDataReader()
-                End If
-
+                ' Renames the existing login, with its rights, instead of creating a second login.
+                MySqlHelper.ExecuteNonQuery(mySqlConnectionInstance, "RENAME USER @oldLogin TO @newLogin", New MySqlParameter("@oldLogin", master_username & "." & oldUsername), New MySqlParameter("@newLogin", master_username & "." & usernameTextbox.Text))
             Else
                 'Create the user
                 createSubUser(usernameTextbox.Text, passwordTextbox.Text, IIf(mode = "Clients", "SELECT", "SELECT, UPDATE, INSERT"))
             End If
+        End If
+
+        'Update the password of a login that existed, whether or not it was renamed
+        If oldUsername <> "" AndAlso oldPassword.Trim <> passwordTextbox.Text.Trim Then
+            ' Must follow the rename, because it names the login by its new name.
+            MySqlHelper.ExecuteNonQuery(mySqlConnectionInstance, "ALTER USER @login IDENTIFIED BY @password", New MySqlParameter("@login", master_username & "." & usernameTextbox.Text), New MySqlParameter("@password", passwordTextbox.Text))
         End If
 
     End Sub

@@ -20,6 +20,7 @@ Module mod_General
 
             IO.File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\" & currentDocumentNumber & ".doc")
         Catch ex As Exception
+            If Monitor.IsEntered(mySqlLockObject) Then Monitor.Exit(mySqlLockObject)
             crystalReportsPreloaded = 0
         End Try
     End Sub
@@ -45,7 +46,7 @@ Module mod_General
         If Not (frm Is Nothing) AndAlso Not (frm.Enabled) Then
             frm.Enabled = True
         End If
-        frm.Cursor = Cursors.Arrow
+        If Not (frm Is Nothing) Then frm.Cursor = Cursors.Arrow
         busy = False
     End Sub
     Public Sub checkList(ByVal stringvalue As String, ByRef comboboxreference As ComboBox)
@@ -92,7 +93,7 @@ Module mod_General
         End Try
     End Function
     Public Function stripNonDesired(ByVal str As String) As String
-        Return Regex.Replace(str, "[\x00-\x09,\x0B-\x0C,\x0E-\x1F,\x7F-\xFF]", "")
+        Return Regex.Replace(str, "[\x00-\x09\x0B-\x0C\x0E-\x1F\x7F-\xFF]", "")
     End Function
     Public Sub ShellandWait(ProcessPath As String)
         Try

@@ -81,7 +81,7 @@ Module mod_db
         End Try
         Return False
     End Function
-    Public Function deleteQuery(tableName As String, Optional ByVal where As String = "") As Boolean
+    Public Function deleteQuery(tableName As String, Optional ByVal where As String = "", Optional ByVal retried As Boolean = False) As Boolean
         verifyConnection()
         Try
             mySqlCommandInstance.CommandText = "DELETE FROM " & tableName & " WHERE " & IIf(where = String.Empty, "TRUE", where)
@@ -89,21 +89,23 @@ Module mod_db
             mySqlDataReaderInstance = mySqlCommandInstance.ExecuteReader()
             Return True
         Catch ex As Exception
-            Return deleteQuery(tableName, where)
+            If retried Then Return False
+            Return deleteQuery(tableName, where, True)
         End Try
     End Function
-    Public Function selectQuery(selection As String, tableName As String, Optional where As String = "", Optional ByVal limit As String = "") As Boolean
+    Public Function selectQuery(selection As String, tableName As String, Optional where As String = "", Optional ByVal limit As String = "", Optional ByVal retried As Boolean = False) As Boolean
         verifyConnection()
         Try
             mySqlCommandInstance.CommandText = "SELECT " & selection & " FROM " & tableName & " WHERE " & IIf(where = String.Empty, "TRUE", where) & IIf(limit = String.Empty, "", " LIMIT " & limit)
             mySqlDataReaderInstance = mySqlCommandInstance.ExecuteReader()
             Return True
         Catch ex As Exception
-            Return selectQuery(selection, tableName, where)
+            If retried Then Return False
+            Return selectQuery(selection, tableName, where, limit, True)
 
         End Try
     End Function
-    Public Function insertQuery(tableName As String, variables() As String, values() As String) As Boolean
+    Public Function insertQuery(tableName As String, variables() As String, values() As String, Optional ByVal retried As Boolean = False) As Boolean
         Dim insertvalues As String = String.Empty
         For i = 0 To values.Length - 1 Step 1
             insertvalues = insertvalues & "'" & makeSQLSafe(values(i)) & "',"
@@ -115,10 +117,11 @@ Module mod_db
             mySqlCommandInstance.ExecuteNonQuery()
             Return True
         Catch ex As Exception
-            Return insertQuery(tableName, variables, values)
+            If retried Then Return False
+            Return insertQuery(tableName, variables, values, True)
         End Try
     End Function
-    Public Function updateQuery(tableName As String, variables() As String, values() As String, Optional where As String = "") As Boolean
+    Public Function updateQuery(tableName As String, variables() As String, values() As String, Optional where As String = "", Optional ByVal retried As Boolean = False) As Boolean
         Dim setvalues As String = String.Empty
         For i = 0 To variables.Length - 1 Step 1
             setvalues = setvalues & variables(i) & " = '" & makeSQLSafe(values(i)) & "',"
@@ -131,17 +134,19 @@ Module mod_db
             mySqlCommandInstance.ExecuteNonQuery()
             Return True
         Catch ex As Exception
-            Return updateQuery(tableName, variables, values, where)
+            If retried Then Return False
+            Return updateQuery(tableName, variables, values, where, True)
         End Try
     End Function
-    Public Function rawQuery(sqlStatement As String) As Boolean
+    Public Function rawQuery(sqlStatement As String, Optional ByVal retried As Boolean = False) As Boolean
         verifyConnection()
         Try
             mySqlCommandInstance.CommandText = sqlStatement
             mySqlCommandInstance.ExecuteNonQuery()
             Return True
         Catch ex As Exception
-            Return rawQuery(sqlStatement)
+            If retried Then Return False
+            Return rawQuery(sqlStatement, True)
         End Try
     End Function
     Public Sub closeDataReader()
@@ -160,15 +165,15 @@ Module mod_db
         Catch ex As Exception
             If ex.Message = "There is already an open DataReader associated with this Connection which must be closed first." Then
                 closeDataReader()
+                verifyConnection()
             End If
-            verifyConnection()
         End Try
     End Sub
     Public Sub createSubUser(ByVal user As String, ByVal pass As String, ByVal permissions As String)
-        selectQuery("User", "mysql.user", "User='" & makeSQLSafe(user) & "'")
+        selectQuery("User", "mysql.user", "User='" & master_username & "." & makeSQLSafe(user) & "'")
         If mySqlDataReaderInstance.HasRows Then
             mySqlDataReaderInstance.Read()
-            If mySqlDataReaderInstance.Item(0).ToString().Trim.ToLower = user.Trim.ToLower Then
+            If mySqlDataReaderInstance.Item(0).ToString().Trim.ToLower = (master_username & "." & user).Trim.ToLower Then
                 closeDataReader()
                 Exit Sub
             End If
@@ -179,7 +184,8 @@ Module mod_db
         Exit Sub
     End Sub
     Public Sub deleteSubUser(ByVal user As String)
-        rawQuery("DELETE FROM mysql.user WHERE USER='" & master_username & "." & makeSQLSafe(user) & "'")
+        verifyConnection()
+        MySqlHelper.ExecuteNonQuery(mySqlConnectionInstance, "DROP USER IF EXISTS @login", New MySqlParameter("@login", master_username & "." & user))
         closeDataReader()
     End Sub
     Public Function makeSQLSafe(ByVal inStr As String)

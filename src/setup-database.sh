@@ -2,8 +2,8 @@
 # Creates the database, its tables (schema.sql) and the master login, as MariaDB's root, and sets
 # the server's sql_mode to one that is not strict: the entry screen saves an emptied charge as '',
 # which a strict server refuses for a number column and a lenient one stores as 0. The master login
-# may rename a row of mysql.user (the setup form renames a client's or server's login that way); on
-# MariaDB that view's definer, mariadb.sys, is given UPDATE on the User column of mysql.global_priv.
+# creates, renames and drops the logins of clients and servers, and reads mysql.user to see whether
+# one exists.
 # Usage: setup-database.sh [database] [master username] [master password]
 set -euo pipefail
 db=${1:-ss}
@@ -19,6 +19,5 @@ USE \`$db\`;
 SOURCE schema.sql;
 GRANT ALL PRIVILEGES ON \`$db\`.* TO '$user'@'%' IDENTIFIED BY '$pass' WITH GRANT OPTION;
 GRANT CREATE USER ON *.* TO '$user'@'%';
-GRANT SELECT, UPDATE, DELETE ON mysql.user TO '$user'@'%';
-GRANT UPDATE (User) ON mysql.global_priv TO 'mariadb.sys'@'localhost';
+GRANT SELECT ON mysql.user TO '$user'@'%';
 SQL

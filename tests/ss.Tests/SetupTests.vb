@@ -86,6 +86,22 @@ Public Class SetupTests
         End Using
     End Sub
 
+    <Theory>
+    <InlineData("Aliases")>
+    <InlineData("Clients")>
+    <InlineData("Servers")>
+    Public Sub PlaceholderOfAnEmptyTableLoadsNothingAndTheListStaysUsable(ByVal mode As String)
+        ResetDatabase()
+        LogIn()
+        Dim setup = OpenSetup(mode)
+
+        setup.nameComboBox.SelectedIndex = 0
+
+        Assert.Equal(setup.nameComboBox.Items(0), setup.nameComboBox.Text)
+        Assert.True(setup.nameComboBox.Enabled)
+        setup.Close()
+    End Sub
+
     <Fact>
     Public Sub EmptiedUsernameRemovesTheLoginAndBlanksThePassword()
         ResetDatabase()
@@ -104,11 +120,12 @@ Public Class SetupTests
         second.buttonSaveClose.PerformClick()
 
         Assert.False(LoginExists(username))
+        Assert.Throws(Of MySqlException)(Function() Connect(MasterUsername & "." & username, "clientpw"))
         Assert.Equal("", Scalar("SELECT password FROM clients WHERE clientname='Acme'"))
     End Sub
 
     <Fact>
-    Public Sub ChangedUsernameRenamesTheLogin()
+    Public Sub ChangedUsernameRenamesTheLoginWithItsRightsAndChangedPasswordIsApplied()
         ResetDatabase()
         Dim firstUsername = NewUsername("s"c), secondUsername = NewUsername("s"c)
         Insert("servers", "servername", "Sam")
@@ -127,6 +144,16 @@ Public Class SetupTests
         Assert.True(LoginExists(secondUsername))
         Assert.False(LoginExists(firstUsername))
         Assert.Equal(secondUsername, Scalar("SELECT username FROM servers WHERE servername='Sam'"))
+        Using server = Connect(MasterUsername & "." & secondUsername, "serverpw")
+            Assert.Equal(1, New MySqlCommand("INSERT INTO records (documentnumber) VALUES (1)", server).ExecuteNonQuery())
+        End Using
+
+        Dim third = OpenSetup("Servers")
+        third.passwordTextbox.Text = "newpw"
+        third.buttonSaveClose.PerformClick()
+
+        Connect(MasterUsername & "." & secondUsername, "newpw").Close()
+        Assert.Throws(Of MySqlException)(Function() Connect(MasterUsername & "." & secondUsername, "serverpw"))
     End Sub
 
 End Class

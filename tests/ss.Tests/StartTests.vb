@@ -15,6 +15,23 @@ Public Class StartTests
         Assert.Equal("2", main.label_totaldocuments.Text)
         Assert.Equal("1", main.Label_outstandingdocuments.Text)
         Assert.Equal(1, crystalReportsPreloaded)
+        setUnBusy(Nothing)
+        Assert.False(busy)
+    End Sub
+
+    <Fact>
+    Public Sub StatementsThatFailForGoodReturnFalse()
+        ResetDatabase()
+        Insert("records", "documentnumber", "1")
+        LogIn()
+
+        Assert.False(selectQuery("*", "no_such_table"))
+        Assert.False(deleteQuery("no_such_table"))
+        Assert.False(insertQuery("records", {"documentnumber"}, {"1"}))
+        Assert.False(updateQuery("records", {"no_such_column"}, {"1"}))
+        Assert.False(rawQuery("NO SUCH STATEMENT"))
+        Assert.True(selectQuery("*", "records"))
+        closeDataReader()
     End Sub
 
     <Fact>
@@ -28,6 +45,7 @@ Public Class StartTests
 
         Assert.False(connecttoserver(True, True))
         Assert.Null(mySqlConnectionInstance)
+        verifyConnection()
     End Sub
 
 End Class

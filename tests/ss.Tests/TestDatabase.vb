@@ -11,7 +11,7 @@ Module TestDatabase
     Private connection As MySqlConnection
 
     Public Function Connect(ByVal username As String, ByVal password As String) As MySqlConnection
-        Dim opened As New MySqlConnection("Server=127.0.0.1;Database=" & TestDatabaseName & ";Uid=" & username & ";Pwd=" & password)
+        Dim opened As New MySqlConnection("Server=127.0.0.1;Database=" & TestDatabaseName & ";Uid=" & username & ";Pwd=" & password & ";Pooling=false")
         opened.Open()
         Return opened
     End Function
