@@ -83,7 +83,7 @@ Public Class frm_debug
                         ' be closed before updateQuery runs.
                         mySqlDataReaderInstance.Close()
 
-                        If rowEndsWithA.IndexOf("001") > 0 Then Stop
+                        If rowEndsWithA.IndexOf("001") > 0 AndAlso Debugger.IsAttached Then Stop
 
                         ' The new value is in the current culture's general date-time format, the
                         ' same form the comparison above tests for.
@@ -116,9 +116,8 @@ Public Class frm_debug
                 Next
             End While
 
-            closeDataReader()
-
         End If
+        closeDataReader()
 
     End Sub
 End Class

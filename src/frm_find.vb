@@ -128,11 +128,12 @@ Public Class frm_find
     End Sub
 
     ''' <summary>
-    ''' Expects a selected item whose second column holds the document number. Passing it through
-    ''' Int32 turns "007" into "7". Text that is not a number throws.
+    ''' Does nothing without a selected item, whose second column holds the document number.
+    ''' Passing it through Int32 turns "007" into "7". Text that is not a number throws.
     ''' </summary>
     Private Sub processFoundItem()
 
+        If ListViewResults.SelectedItems.Count = 0 Then Exit Sub
         currentDocumentNumber = Convert.ToInt32(ListViewResults.SelectedItems(0).SubItems(1).Text()).ToString
 
         frm_mainInstance.updateEntryScreen()

@@ -63,7 +63,7 @@ Partial Public Class frm_main
                 Next
 
                 If maxLength > 0 Then
-                    If maxLength > CType(controlToChange, ComboBox).DropDownHeight Then
+                    If maxLength * 5.5 > CType(controlToChange, ComboBox).DropDownWidth Then
                         CType(controlToChange, ComboBox).DropDownWidth = maxLength * 5.5
                         If CType(controlToChange, ComboBox).DropDownWidth > Me.Width - controlToChange.Left - 30 Then
                             CType(controlToChange, ComboBox).DropDownWidth = Me.Width - controlToChange.Left - 30
@@ -245,11 +245,14 @@ FOUND_WORD:
         If Not mySqlDataReaderInstance.HasRows Then
             closeDataReader()
 
-            ' if there are more than one records, set to the first document
+            ' if there are more than one records, set to the first document, the lowest number
             If getNumberOfRecords() > 1 Then
                 writeToFile("debug.txt", Date.Now, "    ", "Error. Record '" & currentDocumentNumber & "' missing or corrupt.", False)
 
-                currentDocumentNumber = 1
+                selectQuery("MIN(documentnumber)", "records")
+                mySqlDataReaderInstance.Read()
+                currentDocumentNumber = mySqlDataReaderInstance(0).ToString
+                closeDataReader()
                 updateEntryScreen()
 
                 Call setUnBusy(Me)

@@ -10,6 +10,7 @@ Module mod_fileio
             content = ""
             While Not sr.EndOfStream
                 incrementedLine = sr.ReadLine
+                If incrementedLine.IndexOf(delimiter) < 0 Then Continue While
                 currentLineTopic = incrementedLine.Substring(0, incrementedLine.IndexOf(delimiter))
                 If Not (currentLineTopic.ToLower = linetopic.ToLower) Then
                 Else
@@ -35,9 +36,9 @@ Module mod_fileio
             sw = New System.IO.StreamWriter(fs)
             sw.BaseStream.Seek(0, IO.SeekOrigin.Begin)
 
-            Dim foundAt As Integer = content.IndexOf(vbCrLf & linetopic & "=")
+            Dim foundAt As Integer = content.IndexOf(vbCrLf & linetopic & delimiter, StringComparison.OrdinalIgnoreCase)
             Dim endLineAt As Integer
-            If foundAt < 1 And content.IndexOf(linetopic & "=") < 1 Then
+            If foundAt < 1 And content.IndexOf(linetopic & delimiter, StringComparison.OrdinalIgnoreCase) < 1 Then
                 foundAt = 1
                 endLineAt = content.IndexOf(vbCrLf, (foundAt + 2)) + 1
                 If endLineAt < 1 Then
@@ -87,8 +88,8 @@ Module mod_fileio
         sr.BaseStream.Seek(0, IO.SeekOrigin.Begin)
         While Not sr.EndOfStream
             line = sr.ReadLine
-            If (line.Substring(0, line.IndexOf(delimiter)).ToLower = lineTopic.ToLower) Then
-                returnval = line.Substring(line.IndexOf(delimiter) + 1, line.Length - 1 - line.IndexOf(delimiter))
+            If line.IndexOf(delimiter) >= 0 AndAlso (line.Substring(0, line.IndexOf(delimiter)).ToLower = lineTopic.ToLower) Then
+                returnval = line.Substring(line.IndexOf(delimiter) + delimiter.Length)
             End If
         End While
         sr.Close()

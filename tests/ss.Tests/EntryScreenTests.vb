@@ -22,6 +22,10 @@ Public Class EntryScreenTests
         Raise(main.textbox_returnEntryComments, "OnLeave", EventArgs.Empty)
         Assert.Equal("second", Scalar("SELECT returnentrycomments FROM records WHERE documentnumber=1"))
         Assert.Equal("1", Scalar("SELECT COUNT(*) FROM records"))
+
+        main.textbox_returnEntryComments.Text = "Smith, John"
+        Raise(main.textbox_returnEntryComments, "OnLeave", EventArgs.Empty)
+        Assert.Equal("Smith, John", Scalar("SELECT returnentrycomments FROM records WHERE documentnumber=1"))
     End Sub
 
     <Fact>
@@ -107,6 +111,18 @@ Public Class EntryScreenTests
     End Sub
 
     <Fact>
+    Public Sub MissingRecordOneOpensTheLowestNumber()
+        ResetDatabase()
+        Insert("records", "documentnumber", "2", "processentrycourtcasenumber", "CASE-2")
+        Insert("records", "documentnumber", "3", "processentrycourtcasenumber", "CASE-3")
+
+        Dim main = LogIn()
+
+        Assert.Equal("2", main.label_currentrecord.Text)
+        Assert.Equal("CASE-2", main.textbox_processEntryCourtCaseNumber.Text)
+    End Sub
+
+    <Fact>
     Public Sub AddRecordStartsTheNextDocumentEmpty()
         ResetDatabase()
         AddRecords(1)
@@ -165,6 +181,8 @@ Public Class EntryScreenTests
 
         Dim byNumber = Find("2", "DocumentNumber")
         Assert.Equal({"2"}, byNumber.ListViewResults.Items.Cast(Of ListViewItem).Select(Function(item) item.SubItems(1).Text))
+        Raise(byNumber.ListViewResults, "OnKeyUp", New KeyEventArgs(Keys.Enter))
+        Assert.False(byNumber.IsDisposed)
         byNumber.Close()
 
         Dim byField = Find("ient 3", "ClientName")
@@ -194,6 +212,14 @@ Public Class EntryScreenTests
         Assert.Equal("30", readFromFile("config.ini", "=", "lastRecord"))
         Assert.Equal("Alias 3", readFromFile("config.ini", "=", "lastaliasname"))
         Assert.Equal(4, IO.File.ReadAllLines("config.ini").Length)
+
+        ' A key written in another case replaces its line; a blank line is passed over.
+        writeToFile("config.ini", "LASTRECORD", "=", "40", True)
+        IO.File.WriteAllText("config.ini", vbCrLf & IO.File.ReadAllText("config.ini"))
+        writeToFile("config.ini", "lastaliasname", "=", "Alias 4", True)
+        Assert.Equal("40", readFromFile("config.ini", "=", "lastRecord"))
+        Assert.Equal("Alias 4", readFromFile("config.ini", "=", "lastaliasname"))
+        Assert.Equal(TestDatabaseName, readFromFile("config.ini", "=", "database"))
     End Sub
 
 End Class
