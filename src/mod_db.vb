@@ -35,7 +35,7 @@ Module mod_db
 
             If mySqlConnectionInstance Is Nothing OrElse Not isConnected(mySqlConnectionInstance) Then
                 Dim mySqlConnectorInstance As New MySqlConnection()
-                mySqlConnectorInstance.ConnectionString = "Server=" & webServerIP & ";Port=" & 3306 & ";Database='" & databaseName & "';Uid=" & master_username & ";Pwd=" & master_password & ";"
+                mySqlConnectorInstance.ConnectionString = "Server=" & webServerIP & ";Port=" & webServerPort & ";Database='" & databaseName & "';Uid=" & master_username & ";Pwd=" & master_password & ";"
                 mySqlConnectorInstance.Open()
                 mySqlConnectionInstance = mySqlConnectorInstance
             End If
