@@ -86,7 +86,7 @@ Partial Public Class frm_main
             If currentDocumentNumber < 1 Then
                 currentDocumentNumber = 1
             Else
-                lastRecord = selectQuery("*", "records", "DocumentNumber='" & currentDocumentNumber & "'", "")
+                selectQuery("*", "records", "DocumentNumber='" & currentDocumentNumber & "'", "")
                 If Not mySqlDataReaderInstance.HasRows Then
                     currentDocumentNumber = 1
                 End If
@@ -97,7 +97,7 @@ Partial Public Class frm_main
         ' show the selected document number
         updateEntryScreen()
 
-        Text = Text & " - v" & Application.ProductVersion.ToString().Substring(0, Application.ProductVersion.ToString().LastIndexOf("."))
+        Text = Text & " - v" & Application.ProductVersion.Substring(0, Application.ProductVersion.LastIndexOf("."))
 
         ' pre-load crystal reports delivery package on startup if not present
         If crystalReportsPreloaded = True Then
@@ -161,7 +161,7 @@ Partial Public Class frm_main
         Dim fieldName As String
         fieldName = controlName.Substring(controlName.IndexOf("_") + 1)
 
-        Dim videoNumber As String = ""
+        Dim controlValue As String = ""
 
         ' loop through all the controls
         Dim q As Integer
@@ -169,14 +169,14 @@ Partial Public Class frm_main
 
         For Each containerControl3 In controlArray
             If containerControl3.Name.ToLower = controlName.ToLower Then
-                videoNumber = CType(containerControl3, Control).Text
+                controlValue = containerControl3.Text
                 ' only proceed to add a new combo item if this is a combo box control
                 If TypeOf containerControl3 Is ComboBox Then
                     c = CType(containerControl3, ComboBox)
                     For q = 0 To c.Items.Count - 1
 
                         ' if the selected word is in the list, we don't need to add anything; acknowledge this
-                        If c.Items(q).ToString.ToLower = videoNumber.ToLower Then
+                        If c.Items(q).ToString.ToLower = controlValue.ToLower Then
                             GoTo FOUND_WORD
                         End If
                         ' if we've looped through the entire combobox, the selected word obviously was never found
@@ -185,7 +185,7 @@ Partial Public Class frm_main
                         End If
                     Next
                     ' if we've gotten this far it means the user input word isn't in the combobox; add it
-                    saveNewComboItem(controlName, videoNumber)
+                    saveNewComboItem(controlName, controlValue)
 
                     ' reload the combo box
                     reloadComboBox(controlName)
@@ -198,12 +198,11 @@ FOUND_WORD:
 
 
         ' create the record if the user inputs data here, not yet had a chance to record an empty record
-        Dim recordNumber As Integer
-        recordNumber = selectQuery("*", "records", "DocumentNumber='" & currentDocumentNumber & "'", "")
+        selectQuery("*", "records", "DocumentNumber='" & currentDocumentNumber & "'", "")
         If Not mySqlDataReaderInstance Is Nothing Then
-            If isDate(videoNumber) Then
-                Dim newDate As Date = CDate(videoNumber)
-                videoNumber = newDate.ToString
+            If isDate(controlValue) Then
+                Dim newDate As Date = CDate(controlValue)
+                controlValue = newDate.ToString
             End If
             If mySqlDataReaderInstance.HasRows = False Then
                 insertingRecord = True
@@ -214,9 +213,9 @@ FOUND_WORD:
             closeDataReader()
 
             If insertingRecord = True Then
-                insertQuery("records", New String() {"DocumentNumber", fieldName}, New String() {currentDocumentNumber, videoNumber})
+                insertQuery("records", New String() {"DocumentNumber", fieldName}, New String() {currentDocumentNumber, controlValue})
             Else
-                updateQuery("records", New String() {fieldName}, New String() {videoNumber}, "DocumentNumber='" & currentDocumentNumber & "'")
+                updateQuery("records", New String() {fieldName}, New String() {controlValue}, "DocumentNumber='" & currentDocumentNumber & "'")
             End If
 
         End If
@@ -233,7 +232,7 @@ FOUND_WORD:
 
         Call setUnBusy(Me)
 
-        Return videoNumber
+        Return controlValue
     End Function
 
     ' NEW ENTRY SCREEN
@@ -307,7 +306,7 @@ FOUND_WORD:
                                         containerControl3.Text = ""
                                         GoTo CONTINUE_LOOP
                                     End If
-                                    CType(containerControl3, Control).Text = mySqlDataReaderInstance(fieldName).ToString
+                                    containerControl3.Text = mySqlDataReaderInstance(fieldName).ToString
                                 Catch ex As Exception
                                 End Try
                             End If
@@ -332,7 +331,7 @@ CONTINUE_LOOP:
 
     ' UPDATE THE CONFIG CLASS BASED ON THE CURRENT SERVERNAME
     Private Sub updateServerVariables()
-        If CLng(selectQuery("*", "servers", "servername LIKE '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(combobox_returnEntryServerName.Text) & "'", "")) = -1 Then
+        If selectQuery("*", "servers", "servername LIKE '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(combobox_returnEntryServerName.Text) & "'", "") Then
             If mySqlDataReaderInstance.HasRows Then
                 mySqlDataReaderInstance.Read()
                 global_servername = mySqlDataReaderInstance("servername")
@@ -355,7 +354,7 @@ CONTINUE_LOOP:
 
     ' UPDATE THE CLIENT VARIABLES
     Private Sub updateClientVariables(ByVal clientName As String)
-        If CLng(selectQuery("*", "clients", "clientname LIKE '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(clientName, "")) & "'", "")) = -1 Then
+        If selectQuery("*", "clients", "clientname LIKE '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(clientName, "")) & "'", "") Then
             If mySqlDataReaderInstance.HasRows Then
                 mySqlDataReaderInstance.Read()
                 global_clientname = mySqlDataReaderInstance("clientname")
@@ -375,7 +374,7 @@ CONTINUE_LOOP:
 
     ' UPDATE THE CONFIG CLASS BASED ON THE CURRENT ALIASNAME
     Private Sub updateCompanyVariables(ByVal aliasName As String)
-        If CLng(selectQuery("*", "aliases", "aliasname LIKE '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(aliasName, "")) & "'", "")) = -1 Then
+        If selectQuery("*", "aliases", "aliasname LIKE '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(aliasName, "")) & "'", "") Then
             If mySqlDataReaderInstance.HasRows Then
                 mySqlDataReaderInstance.Read()
                 global_aliasname = mySqlDataReaderInstance("aliasname")

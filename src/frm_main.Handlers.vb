@@ -103,7 +103,7 @@ Partial Public Class frm_main
         Dim itemCollectionList As String = readFromFile("config.ini", "=", controlName)
         ' Items in a config.ini entry are separated by the ASCII DEL character (0x7F). An empty
         ' entry splits into one empty string.
-        Dim itemCollectionArray() As String = itemCollectionList.Split(CChar(Chr(&H7F)))
+        Dim itemCollectionArray() As String = itemCollectionList.Split(Chr(&H7F))
 
         Dim i As Integer
         For i = 0 To itemCollectionArray.GetUpperBound(0)
@@ -179,7 +179,7 @@ Partial Public Class frm_main
     ''' </summary>
     Private Sub reloadComboBox(ByRef comboBoxName As String)
         Dim itemCollection As String = readFromFile("config.ini", "=", comboBoxName)
-        Dim itemCollectionArray() As String = itemCollection.Split(CChar(Chr(&H7F)))
+        Dim itemCollectionArray() As String = itemCollection.Split(Chr(&H7F))
 
         Dim i As Integer
 
@@ -225,7 +225,7 @@ Partial Public Class frm_main
                 If Not controlReference.Name = "combobox_returnEntrySex" And Not controlReference.Name = "combobox_returnEntryHair" And Not controlReference.Name = "NumericUpDown_returnEntryAge" And Not controlReference.Name = "NumericUpDown_returnEntryWeight" And Not controlReference.Name = "textbox_returnEntryHeight" And Not controlReference.Name = "textbox_returnEntryEyes" And Not controlReference.Name = "textbox_returnEntryRace" Then
                     ' Each input control is stretched to end customMargin pixels before the group
                     ' box's right edge. For example, width 355, left 100 and margin 8 give 247.
-                    controlReference.Width = CInt(groupBoxReference.Width - controlReference.Left - customMargin)
+                    controlReference.Width = groupBoxReference.Width - controlReference.Left - customMargin
                 End If
             End If
         Next
@@ -321,8 +321,8 @@ Partial Public Class frm_main
         ' Both arrays get Length + 1 slots, because a VB upper bound is inclusive. Slot 0 holds
         ' DocumentNumber and every control shifts up by one. For example, 35 controls give slots 0
         ' to 35.
-        Dim fieldNames(CInt(controlArray.Length)) As String
-        Dim fieldValues(CInt(controlArray.Length)) As String
+        Dim fieldNames(controlArray.Length) As String
+        Dim fieldValues(controlArray.Length) As String
 
         Dim i As Integer
 
@@ -338,7 +338,7 @@ Partial Public Class frm_main
             ' The column name is the control name after its first underscore, as in
             ' convertToControlName with trim. A name with no underscore is used whole, because
             ' IndexOf returns -1 and the start becomes 0.
-            fieldNames(i + 1) = controlArray(i).Name.ToString.Substring(controlArray(i).Name.ToString.IndexOf("_") + 1)
+            fieldNames(i + 1) = controlArray(i).Name.Substring(controlArray(i).Name.IndexOf("_") + 1)
             fieldValues(i + 1) = controlArray(i).Text
         Next
 
