@@ -23,10 +23,10 @@ Public Class frm_debug
 9999:
 
         Dim x As Integer
-        Dim rowEndsWithA As String
+        Dim dateText As String
         Dim fieldName As String
-        Dim columnName As String
-        x = selectQuery("documentnumber, processentrypaymentdate, processentrycourtdate, processentrydateinvoiced, processentrydatereceived, returnentrydateserved, returnentryserverpaydate", _
+        Dim documentNumber As String
+        selectQuery("documentnumber, processentrypaymentdate, processentrycourtdate, processentrydateinvoiced, processentrydatereceived, returnentrydateserved, returnentryserverpaydate", _
                   "records", _
                   "", _
                   "")
@@ -41,15 +41,15 @@ Public Class frm_debug
                 For x = 1 To 6
 
                     If isDate(CStr(mySqlDataReaderInstance(x))) Then
-                        Dim psed As Date = CDate(mySqlDataReaderInstance(x).ToString)
+                        Dim parsedDate As Date = CDate(mySqlDataReaderInstance(x).ToString)
 
                         ' A value already equal to its own Date.ToString form is skipped, so
                         ' values this screen has written are not rewritten.
-                        If (String.Compare(psed.ToString, mySqlDataReaderInstance(x).ToString)) = 0 Then
+                        If (String.Compare(parsedDate.ToString, mySqlDataReaderInstance(x).ToString)) = 0 Then
                             GoTo 200
                         End If
 
-                        rowEndsWithA = mySqlDataReaderInstance(x).ToString
+                        dateText = mySqlDataReaderInstance(x).ToString
 
 100:
                         If x = recordName.documentnumber Then
@@ -77,20 +77,20 @@ Public Class frm_debug
 
                         ' The key must be read before the reader closes. It becomes the update's
                         ' WHERE condition.
-                        columnName = mySqlDataReaderInstance(0).ToString
+                        documentNumber = mySqlDataReaderInstance(0).ToString
 
                         ' Connector/NET allows one open reader per connection, so the reader must
                         ' be closed before updateQuery runs.
                         mySqlDataReaderInstance.Close()
 
-                        If rowEndsWithA.IndexOf("001") > 0 AndAlso Debugger.IsAttached Then Stop
+                        If dateText.IndexOf("001") > 0 AndAlso Debugger.IsAttached Then Stop
 
                         ' The new value is in the current culture's general date-time format, the
                         ' same form the comparison above tests for.
-                        x = updateQuery("records", _
+                        updateQuery("records", _
                                         New String() {fieldName}, _
-                                        New String() {CDate(rowEndsWithA).ToString}, _
-                                        "documentnumber='" & columnName & "'")
+                                        New String() {CDate(dateText).ToString}, _
+                                        "documentnumber='" & documentNumber & "'")
 
 
                         mySqlDataReaderInstance.Close()
@@ -101,14 +101,14 @@ Public Class frm_debug
 200:
                     ' Values with a 2007 year ending in a bare A or P get double spaces collapsed
                     ' and an M appended, so "3/5/07  9:00 A" is written as "3/5/07 9:00 AM".
-                    If CStr(mySqlDataReaderInstance(x).ToString) <> "" _
+                    If mySqlDataReaderInstance(x).ToString <> "" _
                     AndAlso
-                    (CStr(mySqlDataReaderInstance(x).ToString.Substring(mySqlDataReaderInstance(x).ToString.Length - 1, 1)) = "A" Or _
-                    CStr(mySqlDataReaderInstance(x).ToString.Substring(mySqlDataReaderInstance(x).ToString.Length - 1, 1)) = "P") AndAlso _
+                    (mySqlDataReaderInstance(x).ToString.Substring(mySqlDataReaderInstance(x).ToString.Length - 1, 1) = "A" Or _
+                    mySqlDataReaderInstance(x).ToString.Substring(mySqlDataReaderInstance(x).ToString.Length - 1, 1) = "P") AndAlso _
                     (mySqlDataReaderInstance(x).ToString.IndexOf("/2007") > 0 _
                     Or mySqlDataReaderInstance(x).ToString.IndexOf("/07") > 0) Then
 
-                        rowEndsWithA = CStr(mySqlDataReaderInstance(x).ToString.Replace("  ", " ") & "M")
+                        dateText = mySqlDataReaderInstance(x).ToString.Replace("  ", " ") & "M"
                         GoTo 100
 
                     End If
