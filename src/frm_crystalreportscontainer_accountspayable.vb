@@ -25,32 +25,31 @@ Public Class frm_crystalreportscontainer_accountspayable
 
         Dim mySqlDataAdapterInstance As New MySqlDataAdapter
         Dim dataSetInstance As New DataSet
-        Dim holdReturnValue As String = ""
         Dim iterator As Integer
 
         Dim tempTextReportObject As CrystalDecisions.CrystalReports.Engine.TextObject
 
-        Dim accountsPayableFilter As String = String.Empty
+        Dim reportFilter As String = String.Empty
 
 
         ' Matching ignores case. typeOfInvoice must be one of the five values below; any other
         ' leaves the filter empty and the query ends in a bare WHERE.
         Select Case typeOfInvoice.ToLower
             Case "invoice"
-                accountsPayableFilter = "documentnumber = @whereConditional"
+                reportFilter = "documentnumber = @whereConditional"
             Case "aggregate invoice"
-                accountsPayableFilter = "processentrypaymentreceived < (processentryclientcharge + processentrysubpoenacharge + processentryprioritycharge + processentrycustomadditionalservicecharge) AND records.processentryclientname=@whereConditional"
+                reportFilter = "processentrypaymentreceived < (processentryclientcharge + processentrysubpoenacharge + processentryprioritycharge + processentrycustomadditionalservicecharge) AND records.processentryclientname=@whereConditional"
             Case "accounts payable"
                 ' Keeps records where the server fee exceeds the server pay, for example a fee of
                 ' 40 with pay of 25.
-                accountsPayableFilter = "returnentryserverfee > returnentryserverpay"
+                reportFilter = "returnentryserverfee > returnentryserverpay"
             Case "accounts receivable"
                 ' A record is outstanding while the payment is below the sum of the four charges.
                 ' With charges of 50 + 25 + 10 + 0 = 85 and 60 paid, the record is included.
-                accountsPayableFilter = "processentrypaymentreceived < (processentryclientcharge + processentrysubpoenacharge + processentryprioritycharge + processentrycustomadditionalservicecharge)"
+                reportFilter = "processentrypaymentreceived < (processentryclientcharge + processentrysubpoenacharge + processentryprioritycharge + processentrycustomadditionalservicecharge)"
             Case "~preload"
                 ' TRUE selects every row of records.
-                accountsPayableFilter = "TRUE"
+                reportFilter = "TRUE"
         End Select
 
 
@@ -64,7 +63,7 @@ Public Class frm_crystalreportscontainer_accountspayable
             "records.processentrysubpoenacharge, records.processentrycustomadditionalservice, records.processentrycustomadditionalservicecharge, " + _
             "records.returnentrydateserved, records.returnentryservername, records.returnentrypersonserved, records.processentrydateinvoiced, records.returnentryserverpay, records.returnentryserverfee " + _
                         "FROM records " + _
-                                    "WHERE " + accountsPayableFilter
+                                    "WHERE " + reportFilter
 
         mySqlDataAdapterInstance.SelectCommand = New MySqlCommand(mySqlCommandInstance.CommandText)
         mySqlDataAdapterInstance.SelectCommand.Connection = mySqlConnectionInstance

@@ -18,20 +18,16 @@ Public Class frm_crystalreportscontainer_pendingPapers
     Sub runReport(ByVal typeOfInvoice As String)
         Dim dataAdapter As New MySqlDataAdapter
         Dim dataSetInstance As New DataSet
-        Dim selectQuery As String
         Dim x As Integer
-        selectQuery = ""
 
         Me.Text = typeOfInvoice
 
         crystalReportInstance = New CrystalReport_pendingPapers
 
-        Dim defaultSortColumn As String = String.Empty
-        ' Despite its name this is a WHERE condition: only rows whose served date is an empty
-        ' string count as pending.
-        defaultSortColumn = "returnentrydateserved=''"
+        ' Only rows whose served date is an empty string count as pending.
+        Dim pendingFilter As String = "returnentrydateserved=''"
         mySqlCommandInstance.CommandText = "SELECT * FROM records WHERE documentnumber>0 AND " &
-          defaultSortColumn
+          pendingFilter
 
         ' Only the SQL text is taken from the shared command. The query runs on the shared
         ' connection, which is checked just before Fill.
@@ -49,13 +45,13 @@ Public Class frm_crystalreportscontainer_pendingPapers
             For x = 0 To dataSetInstance.Tables(0).DefaultView.Table.Rows.Count - 1
                 If isDate(CStr(dataSetInstance.Tables(0).DefaultView.Table.Rows(x).Item(3))) Then _
                     dataSetInstance.Tables(0).DefaultView.Table.Rows(x).Item(3) = _
-                    CStr(CDate(dataSetInstance.Tables(0).DefaultView.Table.Rows(x).Item(3)).ToShortDateString) 'court filing date
+                    CDate(dataSetInstance.Tables(0).DefaultView.Table.Rows(x).Item(3)).ToShortDateString 'court filing date
                 If isDate(CStr(dataSetInstance.Tables(0).DefaultView.Table.Rows(x).Item(15))) Then _
                     dataSetInstance.Tables(0).DefaultView.Table.Rows(x).Item(15) = _
-                    CStr(CDate(dataSetInstance.Tables(0).DefaultView.Table.Rows(x).Item(15)).ToShortDateString) 'date invoice date
+                    CDate(dataSetInstance.Tables(0).DefaultView.Table.Rows(x).Item(15)).ToShortDateString 'date invoice date
                 If isDate(CStr(dataSetInstance.Tables(0).DefaultView.Table.Rows(x).Item(18))) Then _
                     dataSetInstance.Tables(0).DefaultView.Table.Rows(x).Item(18) = _
-                    CStr(CDate(dataSetInstance.Tables(0).DefaultView.Table.Rows(x).Item(18)).ToShortDateString) 'serve date
+                    CDate(dataSetInstance.Tables(0).DefaultView.Table.Rows(x).Item(18)).ToShortDateString 'serve date
             Next
         End If
 
