@@ -33,27 +33,26 @@ Public Class frm_find
     End Sub
 
     Private Sub button_findRecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button_findRecord.Click
-        Dim x As Long
+        Dim queryRan As Boolean
         'run query with wildcard
 
         If ComboBox_searchfor.Text = "*" Then
-            x = selectQuery("*", "records", "", "")
+            queryRan = selectQuery("*", "records", "", "")
 
         Else
 
             ' Document numbers must match exactly. Other fields match anywhere in the value, so
             ' "smith" also finds "Goldsmith".
             If combobox_searchin.Text = "DocumentNumber" Then
-                x = selectQuery("*", "records", "documentnumber = '" & MySqlHelper.EscapeString(ComboBox_searchfor.Text) & "'", "")
+                queryRan = selectQuery("*", "records", "documentnumber = '" & MySqlHelper.EscapeString(ComboBox_searchfor.Text) & "'", "")
             Else
-                x = selectQuery("*", "records", frm_mainInstance.convertToControlName(combobox_searchin.Text, True) & _
+                queryRan = selectQuery("*", "records", frm_mainInstance.convertToControlName(combobox_searchin.Text, True) & _
                                                 " LIKE '%" & MySqlHelper.EscapeString(ComboBox_searchfor.Text) & "%'", "")
             End If
 
         End If
 
-        ' Not on a Long is bitwise, so only a result of -1 (True) keeps the form open.
-        If Not x Then
+        If Not queryRan Then
             Me.Close()
             Exit Sub
         End If

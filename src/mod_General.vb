@@ -68,7 +68,6 @@ Module mod_General
     End Sub
     Public Function findControl(controlName As String, parentControl As Control) As Control
         For Each ctl As Control In parentControl.Controls
-            Dim found As Boolean = True
             If ctl.Name.ToLower = controlName.ToLower Then
                 Return ctl
             Else
