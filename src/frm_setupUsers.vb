@@ -168,7 +168,7 @@ Public Class frm_setupUsers
             ' still hold the values loaded for this record. After updateGlobals they would equal
             ' the textboxes and no change would be seen. This call may also blank passwordTextbox,
             ' which has to happen before the password is copied into fieldsValues.
-            createEditorRemoveUser(global_clientusername, global_clientpassword)
+            createEditOrRemoveUser(global_clientusername, global_clientpassword)
             ReDim fieldsToUpdate(11)
             ReDim fieldsValues(11)
             fieldsToUpdate(0) = "clientfein" : fieldsValues(0) = idTextbox.Text
@@ -186,7 +186,7 @@ Public Class frm_setupUsers
         ElseIf mode = "Servers" Then
             ' Same ordering as for clients. A new server login gets SELECT, UPDATE and INSERT
             ' rights, where a client login gets SELECT only.
-            createEditorRemoveUser(global_serverusername, global_serverpassword)
+            createEditOrRemoveUser(global_serverusername, global_serverpassword)
             ReDim fieldsToUpdate(12)
             ReDim fieldsValues(12)
             fieldsToUpdate(0) = "servercity" : fieldsValues(0) = cityTextbox.Text
@@ -438,7 +438,7 @@ Public Class frm_setupUsers
         ElseIf mode = "Aliases" Then
             populateAlias(name)
         End If
-        ' After every load the globals match the form. createEditorRemoveUser compares against
+        ' After every load the globals match the form. createEditOrRemoveUser compares against
         ' these values at save time.
         updateGlobals()
     End Sub
@@ -494,7 +494,7 @@ Public Class frm_setupUsers
     ''' allows at most 4 characters. Comparisons trim spaces, so a name that changed only by
     ''' surrounding spaces counts as unchanged.
     ''' </summary>
-    Private Sub createEditorRemoveUser(ByVal oldUsername As String, ByVal oldPassword As String)
+    Private Sub createEditOrRemoveUser(ByVal oldUsername As String, ByVal oldPassword As String)
 
         'Delete the subuser if the new username field is empty
         If usernameTextbox.Text.Trim = "" Then
